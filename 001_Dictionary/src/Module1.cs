@@ -1,15 +1,9 @@
-using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Collections.Generic;
 
 namespace Dictionary
 {
-    /// <summary>
-    /// StandardModule marks this as a module: its members can be used without qualifying by the
-    /// type name, and no instance is ever created.
-    /// </summary>
-    [StandardModule]
-    internal sealed class Module1
+    internal static class Module1
     {
         [STAThread]
         public static void Main()
