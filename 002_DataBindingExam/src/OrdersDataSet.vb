@@ -47,7 +47,7 @@ Namespace OrdersDataSetTableAdapters
                 AddHandler adapter.RowUpdated,
                     Sub(sender, e)
                         If e.StatementType = StatementType.Insert AndAlso e.Status = UpdateStatus.Continue Then
-                            e.Row("CustomerID") = CType(e.Command, MySqlCommand).LastInsertedId
+                            e.Row("CustomerID") = e.Command.LastInsertedId
                         End If
                     End Sub
                 Return adapter.Update(dataTable)
